@@ -65,7 +65,7 @@ namespace WSBRIDGELib
     /// interop splits this string on nulls to find the event interface the control raises.
     /// </summary>
     [ComImport, Guid("4951FC68-AB6E-483A-AE51-62ABD5D190EB"), TypeLibType(TypeLibTypeFlags.FCanCreate), ComSourceInterfaces("WSBRIDGELib._IwsBridgeCtlEvents\0\0"), ClassInterface(ClassInterfaceType.None)]
-    public class wsBridgeCtlClass : IwsBridgeCtl, wsBridgeCtl, _IwsBridgeCtlEvents_Event
+    public partial class wsBridgeCtlClass : IwsBridgeCtl, wsBridgeCtl, _IwsBridgeCtlEvents_Event
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(3)]
         public virtual extern short Start();

@@ -242,7 +242,7 @@ Namespace VC
     End Class
     
     ''' <summary>
-    ''' The address goes out as a wsAddress object at Order 1, after the user ID.
+    ''' The address goes out as a Address object at Order 1, after the user ID.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -253,13 +253,13 @@ Namespace VC
         Public userid As Integer
         
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1)>  _
-        Public address As wsAddress
+        Public address As Address
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal userid As Integer, ByVal address As wsAddress)
+        Public Sub New(ByVal userid As Integer, ByVal address As Address)
             MyBase.New
             Me.userid = userid
             Me.address = address
@@ -282,16 +282,16 @@ Namespace VC
         ''' may be Nothing.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
-        Public UpdateCustomerAddressResult As wsAddress
+        Public UpdateCustomerAddressResult As Address
         
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1)>  _
-        Public address As wsAddress
+        Public address As Address
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal UpdateCustomerAddressResult As wsAddress, ByVal address As wsAddress)
+        Public Sub New(ByVal UpdateCustomerAddressResult As Address, ByVal address As Address)
             MyBase.New
             Me.UpdateCustomerAddressResult = UpdateCustomerAddressResult
             Me.address = address
@@ -307,13 +307,13 @@ Namespace VC
         Public userid As Integer
         
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1)>  _
-        Public address As wsAddress
+        Public address As Address
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal userid As Integer, ByVal address As wsAddress)
+        Public Sub New(ByVal userid As Integer, ByVal address As Address)
             MyBase.New
             Me.userid = userid
             Me.address = address

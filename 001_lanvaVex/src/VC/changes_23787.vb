@@ -1,7 +1,7 @@
 Imports System.xml
 Imports System.xml.serialization
 Imports System.data
-Imports lanvaVex.wsBridge
+Imports lanvaVex.VC
 
 Namespace VC
     ''' <summary>
@@ -50,13 +50,13 @@ Namespace VC
         ''' constructor leaves it as Nothing, so code that reads it should test for Nothing first.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public getSubChoiceSetsForChoiceResult As wsBridge.ChoiceCategoryCollection
+        Public getSubChoiceSetsForChoiceResult As VC.ChoiceCategoryCollection
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal getSubChoiceSetsForChoiceResult As wsBridge.ChoiceCategoryCollection)
+        Public Sub New(ByVal getSubChoiceSetsForChoiceResult As VC.ChoiceCategoryCollection)
             MyBase.New()
             Me.getSubChoiceSetsForChoiceResult = getSubChoiceSetsForChoiceResult
         End Sub
@@ -94,13 +94,13 @@ Namespace VC
         ''' This result is Nothing until it is set, just like the sub choice set result.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public getChoiceSetsForChoiceResult As wsBridge.ChoiceCategoryCollection
+        Public getChoiceSetsForChoiceResult As VC.ChoiceCategoryCollection
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal getChoiceSetsForChoiceResult As wsBridge.ChoiceCategoryCollection)
+        Public Sub New(ByVal getChoiceSetsForChoiceResult As VC.ChoiceCategoryCollection)
             MyBase.New()
             Me.getChoiceSetsForChoiceResult = getChoiceSetsForChoiceResult
         End Sub
@@ -134,13 +134,13 @@ Namespace VC
         ''' set.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetPrintersForChoiceResult As wsBridge.PrintQueueSettingsCollection
+        Public GetPrintersForChoiceResult As VC.PrintQueueSettingsCollection
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetPrintersForChoiceResult As wsBridge.PrintQueueSettingsCollection)
+        Public Sub New(ByVal GetPrintersForChoiceResult As VC.PrintQueueSettingsCollection)
             MyBase.New()
             Me.GetPrintersForChoiceResult = GetPrintersForChoiceResult
         End Sub
@@ -222,13 +222,13 @@ Namespace VC
         ''' and callers that loop over it should allow for both.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetAllMenuItemsResult() As lanvaVex.wsBridge.MenuItem
+        Public GetAllMenuItemsResult() As VC.MenuItem
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetAllMenuItemsResult() As lanvaVex.wsBridge.MenuItem)
+        Public Sub New(ByVal GetAllMenuItemsResult() As VC.MenuItem)
             MyBase.New()
             Me.GetAllMenuItemsResult = GetAllMenuItemsResult
         End Sub
@@ -243,13 +243,13 @@ Namespace VC
         ''' The categories come back as a CategoryCollection, which is Nothing until it is set.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetAllActiveCategoriesResult As wsBridge.CategoryCollection
+        Public GetAllActiveCategoriesResult As VC.CategoryCollection
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetAllActiveCategoriesResult As wsBridge.CategoryCollection)
+        Public Sub New(ByVal GetAllActiveCategoriesResult As VC.CategoryCollection)
             MyBase.New()
             Me.GetAllActiveCategoriesResult = GetAllActiveCategoriesResult
         End Sub
@@ -328,13 +328,13 @@ Namespace VC
         ''' The taxes come back as an array, which may be Nothing or empty.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetTaxesForRevClassResult() As wsBridge.Tax
+        Public GetTaxesForRevClassResult() As VC.Tax
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetTaxesForRevClassResult() As wsBridge.Tax)
+        Public Sub New(ByVal GetTaxesForRevClassResult() As VC.Tax)
             MyBase.New()
             Me.GetTaxesForRevClassResult = GetTaxesForRevClassResult
         End Sub
@@ -370,13 +370,13 @@ Namespace VC
         ''' The items for a tax come back as an array, which may be Nothing or empty.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetItemsForTaxResult() As wsBridge.MenuItem
+        Public GetItemsForTaxResult() As VC.MenuItem
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetItemsForTaxResult() As wsBridge.MenuItem)
+        Public Sub New(ByVal GetItemsForTaxResult() As VC.MenuItem)
             MyBase.New()
             Me.GetItemsForTaxResult = GetItemsForTaxResult
         End Sub
@@ -391,13 +391,13 @@ Namespace VC
         ''' The users for a job come back as a UserCollection, which is Nothing until it is set.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetUsersForJobResult As wsBridge.UserCollection
+        Public GetUsersForJobResult As VC.UserCollection
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetUsersForJobResult As wsBridge.UserCollection)
+        Public Sub New(ByVal GetUsersForJobResult As VC.UserCollection)
             MyBase.New()
             Me.GetUsersForJobResult = GetUsersForJobResult
         End Sub
@@ -434,13 +434,13 @@ Namespace VC
         ''' The tender types come back as a TenderTypeCollection, which is Nothing until it is set.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetTenderTypesResult As wsBridge.TenderTypeCollection
+        Public GetTenderTypesResult As VC.TenderTypeCollection
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetTenderTypesResult As wsBridge.TenderTypeCollection)
+        Public Sub New(ByVal GetTenderTypesResult As VC.TenderTypeCollection)
             MyBase.New()
             Me.GetTenderTypesResult = GetTenderTypesResult
         End Sub
@@ -469,13 +469,13 @@ Namespace VC
         ''' The users come back as an array of wsUser, which may be Nothing or empty.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetUsersResult() As wsBridge.wsUser
+        Public GetUsersResult() As VC.wsUser
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetUsersResult() As wsBridge.wsUser)
+        Public Sub New(ByVal GetUsersResult() As VC.wsUser)
             MyBase.New()
             Me.GetUsersResult = GetUsersResult
         End Sub
@@ -530,13 +530,13 @@ Namespace VC
         ''' empty, for example when pageNumber lies beyond the available rows.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetAllCustomersResult() As wsBridge.wsCustomerResult
+        Public GetAllCustomersResult() As VC.wsCustomerResult
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetAllCustomersResult() As lanvaVex.wsBridge.wsCustomerResult)
+        Public Sub New(ByVal GetAllCustomersResult() As VC.wsCustomerResult)
             MyBase.New()
             Me.GetAllCustomersResult = GetAllCustomersResult
         End Sub
@@ -570,13 +570,13 @@ Namespace VC
     Public Class GetTablesResponse
 
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetTablesResult As wsBridge.TableCollection
+        Public GetTablesResult As VC.TableCollection
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetTablesResult As wsBridge.TableCollection)
+        Public Sub New(ByVal GetTablesResult As VC.TableCollection)
             MyBase.New()
             Me.GetTablesResult = GetTablesResult
         End Sub
@@ -617,13 +617,13 @@ Namespace VC
     Public Class getTablesByAreaResponse
 
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public getTablesByAreaResult As wsBridge.TableCollection
+        Public getTablesByAreaResult As VC.TableCollection
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal getTablesByAreaResult As wsBridge.TableCollection)
+        Public Sub New(ByVal getTablesByAreaResult As VC.TableCollection)
             MyBase.New()
             Me.getTablesByAreaResult = getTablesByAreaResult
         End Sub
@@ -660,13 +660,13 @@ Namespace VC
         ''' The table areas come back as a TableAreaCollection, which is Nothing until it is set.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetTableAreasResult As wsBridge.TableAreaCollection
+        Public GetTableAreasResult As VC.TableAreaCollection
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetTableAreasResult As wsBridge.TableAreaCollection)
+        Public Sub New(ByVal GetTableAreasResult As VC.TableAreaCollection)
             MyBase.New()
             Me.GetTableAreasResult = GetTableAreasResult
         End Sub
@@ -702,13 +702,13 @@ Namespace VC
         ''' The whole FullMenu comes back in one element. It is Nothing until it is filled.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetAllMenuforScreenCateResult As wsBridge.FullMenu
+        Public GetAllMenuforScreenCateResult As VC.FullMenu
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetAllMenuforScreenCateResult As wsBridge.FullMenu)
+        Public Sub New(ByVal GetAllMenuforScreenCateResult As VC.FullMenu)
             MyBase.New()
             Me.GetAllMenuforScreenCateResult = GetAllMenuforScreenCateResult
         End Sub
@@ -736,13 +736,13 @@ Namespace VC
         ''' The wsMenu result is Nothing when the response is created with the empty constructor.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetMenuResult As wsBridge.wsMenu
+        Public GetMenuResult As VC.wsMenu
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetMenuResult As wsBridge.wsMenu)
+        Public Sub New(ByVal GetMenuResult As VC.wsMenu)
             MyBase.New()
             Me.GetMenuResult = GetMenuResult
         End Sub
@@ -758,13 +758,13 @@ Namespace VC
         ''' Writing the type with its full namespace path keeps it distinct from the two members.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public DOLOGetMenuResult As lanvaVex.wsBridge.DOLOGetMenuResult
+        Public DOLOGetMenuResult As VC.DOLOGetMenuResult
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal DOLOGetMenuResult As lanvaVex.wsBridge.DOLOGetMenuResult)
+        Public Sub New(ByVal DOLOGetMenuResult As VC.DOLOGetMenuResult)
             MyBase.New()
             Me.DOLOGetMenuResult = DOLOGetMenuResult
         End Sub
@@ -800,13 +800,13 @@ Namespace VC
         ''' The single wsMenuItem result is Nothing until it is set.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetMenuItemResult As wsBridge.wsMenuItem
+        Public GetMenuItemResult As VC.wsMenuItem
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetMenuItemResult As wsBridge.wsMenuItem)
+        Public Sub New(ByVal GetMenuItemResult As VC.wsMenuItem)
             MyBase.New()
             Me.GetMenuItemResult = GetMenuItemResult
         End Sub
@@ -834,13 +834,13 @@ Namespace VC
         ''' The RestaurantInfo result is Nothing until it is set.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetRestaurantInfoResult As wsBridge.RestaurantInfo
+        Public GetRestaurantInfoResult As VC.RestaurantInfo
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetRestaurantInfoResult As wsBridge.RestaurantInfo)
+        Public Sub New(ByVal GetRestaurantInfoResult As VC.RestaurantInfo)
             MyBase.New()
             Me.GetRestaurantInfoResult = GetRestaurantInfoResult
         End Sub
@@ -855,13 +855,13 @@ Namespace VC
         ''' The connection info result is Nothing until it is set.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public GetDatabaseConnectionInfoResult As wsBridge.wsDatabaseConnectionInfo
+        Public GetDatabaseConnectionInfoResult As VC.wsDatabaseConnectionInfo
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal GetDatabaseConnectionInfoResult As wsBridge.wsDatabaseConnectionInfo)
+        Public Sub New(ByVal GetDatabaseConnectionInfoResult As VC.wsDatabaseConnectionInfo)
             MyBase.New()
             Me.GetDatabaseConnectionInfoResult = GetDatabaseConnectionInfoResult
         End Sub
@@ -884,7 +884,7 @@ Namespace VC
         ''' constructor takes them in that same order.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1)> _
-        Public address As wsBridge.wsAddress
+        Public address As VC.Address
 
         Public Sub New()
             MyBase.New()
@@ -894,7 +894,7 @@ Namespace VC
         ''' The arguments are assigned in the same order as the body elements, with the id first and
         ''' then the address.
         ''' </summary>
-        Public Sub New(ByVal userid As Integer, ByVal address As wsBridge.wsAddress)
+        Public Sub New(ByVal userid As Integer, ByVal address As VC.Address)
             MyBase.New()
             Me.userid = userid
             Me.address = address
@@ -907,17 +907,17 @@ Namespace VC
     Public Class AddCustomerAddressResponse
 
         ''' <summary>
-        ''' The response returns its own wsAddress in AddCustomerAddressResult. It is a separate
+        ''' The response returns its own Address in AddCustomerAddressResult. It is a separate
         ''' field from the address member of the request message.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)> _
-        Public AddCustomerAddressResult As wsBridge.wsAddress
+        Public AddCustomerAddressResult As VC.Address
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal AddCustomerAddressResult As wsBridge.wsAddress)
+        Public Sub New(ByVal AddCustomerAddressResult As VC.Address)
             MyBase.New()
             Me.AddCustomerAddressResult = AddCustomerAddressResult
         End Sub
@@ -939,13 +939,13 @@ Namespace VC
         ''' Order 1 places the customer element after userID inside the UpdateCustomer wrapper.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1)> _
-        Public customer As wsBridge.wsPerson
+        Public customer As VC.Person
 
         Public Sub New()
             MyBase.New()
         End Sub
 
-        Public Sub New(ByVal userID As Integer, ByVal customer As wsBridge.wsPerson)
+        Public Sub New(ByVal userID As Integer, ByVal customer As VC.Person)
             MyBase.New()
             Me.userID = userID
             Me.customer = customer

@@ -731,9 +731,9 @@ Namespace VC
      System.Runtime.Serialization.KnownTypeAttribute(GetType(wsCategory)), _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(wsChoice)), _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(wsMenuItem)), _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(wsAddress)), _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(Address)), _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(wsDiscount)), _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(wsPerson)), _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(Person)), _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(wsChoiceCategory))> _
     Public Class wsItemTemplate
         Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged

@@ -372,7 +372,7 @@ Namespace VC
         Private SerialNumberField As String
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private WSLicenseField As License
+        Private WSLicenseField As wsLicense
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property BrainAddress() As String
@@ -479,7 +479,7 @@ Namespace VC
         End Property
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property WSLicense() As License
+        Public Property WSLicense() As wsLicense
             Get
                 Return Me.WSLicenseField
             End Get

@@ -104,7 +104,7 @@ Public Class wsMembership
     Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
 
     <System.Runtime.Serialization.OptionalFieldAttribute()> _
-        Private CustomerField As wsPerson
+        Private CustomerField As Person
 
     <System.Runtime.Serialization.OptionalFieldAttribute()> _
         Private MembershipIdField As String
@@ -125,12 +125,12 @@ Public Class wsMembership
     End Property
 
     <System.Runtime.Serialization.DataMemberAttribute()> _
-    Public Property Customer() As wsPerson
+    Public Property Customer() As Person
         Get
             Return Me.CustomerField
         End Get
-        Set(ByVal value As wsPerson)
-            ' The customer is compared by reference. A separate but identical wsPerson counts as a
+        Set(ByVal value As Person)
+            ' The customer is compared by reference. A separate but identical Person counts as a
             ' change, while edits made inside the same instance raise nothing here.
             If (Object.ReferenceEquals(Me.CustomerField, value) <> True) Then
                 Me.CustomerField = value
