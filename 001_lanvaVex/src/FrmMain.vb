@@ -465,5 +465,232 @@ Partial Public Class FrmMain
         End Try
     End Function
 
+    Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        GetMyPath()
+
+        Try
+            ConfigSettings.mSettings.EnableLog = ReadSetting("EnableLog", False)
+            ConfigSettings.mSettings.EnableLogdw = ReadSetting("EnableLogdw", False)
+            ConfigSettings.mSettings.EnableHold = ReadSetting("EnableHold", False)
+            ConfigSettings.mSettings.EnableForceCall = ReadSetting("EnableForceCall", False)
+            ConfigSettings.mSettings.CallConvertDataTimer = ReadSetting("CallConvertDataTimer", TimeSpan.Zero)
+            ConfigSettings.mSettings.ForceConvertatTime = ReadSetting("ForceConvertatTime", TimeSpan.Zero)
+            ConfigSettings.mSettings.DeclineConvertFromTime = ReadSetting("DeclineConvertFromTime", TimeSpan.Zero)
+            ConfigSettings.mSettings.DeclineConvertToTime = ReadSetting("DeclineConvertToTime", TimeSpan.Zero)
+            ConfigSettings.mSettings.AutoExitTime = ReadSetting("AutoExitTime", TimeSpan.Zero)
+            ConfigSettings.ConfigFileReadSetting("address", AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
+
+            bGNeedPrint = ReadSetting("NeedPrint", bGNeedPrint)
+            bGNeedPrintOnPost = ReadSetting("NeedPrintOnPost", bGNeedPrintOnPost)
+            bGNeedPrintCCPre = ReadSetting("NeedPrintCCPre", bGNeedPrintCCPre)
+            bGNeedPrintCCPost = ReadSetting("NeedPrintCCPost", bGNeedPrintCCPost)
+            bGNeedPrintCCSale = ReadSetting("NeedPrintCCSale", bGNeedPrintCCSale)
+            iCCPreCopies = ReadSetting("CCPreCopies", iCCPreCopies)
+            iCCPostCopies = ReadSetting("CCPostCopies", iCCPostCopies)
+            iCCSaleCopies = ReadSetting("CCSaleCopies", iCCSaleCopies)
+            iticketPostCopies = ReadSetting("TicketPostCopies", iticketPostCopies)
+            GPrintID = ReadSetting("PrintID", GPrintID)
+            GEnableAllTicketsinOrderList = ReadSetting("EnableAllTicketsInOrderList", GEnableAllTicketsinOrderList)
+            GGetAllOpenTicketByName = ReadSetting("GetAllOpenTicketByName", GGetAllOpenTicketByName)
+            GsPayCashID = ReadSetting("PayCashID", GsPayCashID)
+            GsPayCash = ReadSetting("PayCash", GsPayCash)
+            gIntervalFromTime = CDec(ReadSetting("IntervalFromTime", TimeSpan.Zero).TotalHours)
+            gIntervalToTime = CDec(ReadSetting("IntervalToTime", TimeSpan.Zero).TotalHours)
+            ChangeIntervalTimer.Tag = ReadSetting("IntervalInWindow", 0)
+
+            GEnableDeclineTime = ConfigSettings.mSettings.DeclineConvertFromTime <> ConfigSettings.mSettings.DeclineConvertToTime
+            gDeclineFromTime = CDec(ConfigSettings.mSettings.DeclineConvertFromTime.TotalHours)
+            gDeclineToTime = CDec(ConfigSettings.mSettings.DeclineConvertToTime.TotalHours)
+        Catch ex As Exception
+            SaveErrorToLog(ex.Message)
+        End Try
+
+        Dim strErr As String = ""
+        Try
+            m_conBasedata = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & m_strBasedataName)
+            m_cmdSelect = New OleDbCommand("", m_conBasedata)
+            m_cmdUpdate = New OleDbCommand("", m_conBasedata)
+            If Not getConfig("IsAutoPost", strErr) Then SaveErrorToLog(strErr)
+
+            If m_conBasedata.State = ConnectionState.Closed Then m_conBasedata.Open()
+            m_cmdSelect.CommandText = "Select PayDefID, SequenceNo, DisplayName, PaymentTypeID, PaymentSubTypeID, PayValue From PayDef Order By SequenceNo"
+            m_readerSelect = m_cmdSelect.ExecuteReader()
+            While m_readerSelect.Read()
+                Dim DefPay As New Paydefs
+                DefPay.PayDefID = CStr(m_readerSelect.Item("PayDefID"))
+                DefPay.SequenceNo = CStr(m_readerSelect.Item("SequenceNo"))
+                DefPay.DisplayName = CStr(m_readerSelect.Item("DisplayName"))
+                DefPay.PaymentTypeID = CInt(m_readerSelect.Item("PaymentTypeID"))
+                DefPay.PaymentSubTypeID = CInt(m_readerSelect.Item("PaymentSubTypeID"))
+                DefPay.PayValue = CStr(m_readerSelect.Item("PayValue"))
+                DefpayCollection.Add(DefPay)
+            End While
+            m_readerSelect.Close()
+        Catch ex As Exception
+            SaveErrorToLog(ex.Message)
+        Finally
+            If m_conBasedata IsNot Nothing Then m_conBasedata.Close()
+        End Try
+
+        m_methodIn = New DelegateForTcpBridge(AddressOf OnBridgeMessageArrived)
+        m_methodOut = New DelegateForTcpBridge(AddressOf OnBridgeMessageLeaving)
+        Try
+            AxwsBridgeCtl1.Start()
+        Catch ex As Exception
+            SaveErrorToLog(ex.Message)
+        End Try
+
+        Try
+            AutoConvertTimer.Interval = CInt(ConfigSettings.mSettings.CallConvertDataTimer.TotalMilliseconds)
+            AutoConvertTimer.Tag = 0
+            AutoConvertTimer.Enabled = True
+        Catch ex As Exception
+            SaveErrorToLog(ex.Message)
+        End Try
+        OrgInterval = AutoConvertTimer.Interval
+        CheckTimer.Enabled = ConfigSettings.mSettings.EnableForceCall
+        ConvertTimer1.Tag = 0
+        ConvertTimer1.Enabled = True
+        ChangeIntervalTimer.Enabled = gIntervalFromTime <> gIntervalToTime
+        gEnableKick = True
+        m_bRunning = True
+    End Sub
+
+    ''' <summary>
+    ''' The appSetting of that key, converted to the type of value; value when the key is absent.
+    ''' </summary>
+    Private Function ReadSetting(ByVal key As String, ByVal value As Object) As Object
+        Dim strValue As String = ConfigurationManager.AppSettings(key)
+        If strValue Is Nothing Then Return value
+        If TypeOf value Is TimeSpan Then Return TimeSpan.Parse(strValue)
+        Return Convert.ChangeType(strValue, value.GetType(), Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    Private Sub SaveMessageToLog(ByVal strData As String, ByVal index As Short)
+        WriteLog("BridgeMessage.log", "[" & index & "] " & strData)
+    End Sub
+
+    Private Sub SaveErrorToLog(ByVal strMessage As String)
+        WriteLog("BridgeError.log", strMessage)
+    End Sub
+
+    Private Sub SaveErrorToLogdw(ByVal strMessage As String)
+        WriteLog("BridgeDalbelio.log", strMessage)
+    End Sub
+
+    Private Sub WriteLog(ByVal strFileName As String, ByVal strLine As String)
+        Try
+            Directory.CreateDirectory(m_strLogPath)
+            File.AppendAllText(m_strLogPath & strFileName, Now.ToString("yyyy-MM-dd HH:mm:ss.fff") & " " & strLine & vbCrLf)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The text without the characters that XML 1.0 forbids, so LoadXml accepts it.
+    ''' </summary>
+    Private Function XmlCharacterWhitelist(ByVal strText As String) As String
+        If strText Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder(strText.Length)
+        Dim i As Integer = 0
+        While i < strText.Length
+            If Char.IsHighSurrogate(strText(i)) AndAlso i + 1 < strText.Length AndAlso Char.IsLowSurrogate(strText(i + 1)) Then
+                sb.Append(strText, i, 2)
+                i += 1
+            ElseIf System.Xml.XmlConvert.IsXmlChar(strText(i)) Then
+                sb.Append(strText(i))
+            End If
+            i += 1
+        End While
+        Return sb.ToString
+    End Function
+
+    ''' <summary>
+    ''' Looks the password up among the service's active users. False with the message when the
+    ''' call fails; True with an empty user ID and a message when no user has that password.
+    ''' </summary>
+    Private Function GetEmployee(ByVal sPassword As String, ByRef strUserID As String, ByRef sGroupID As String, ByRef sServerName As String, ByRef sDisplayName As String, ByRef strErrorMessage As String) As Boolean
+        Try
+            If ConfigSettings.mSettings.EnableLogdw Then SaveErrorToLogdw("0 GetAllUsers")
+            Dim rep As VC.GetAllUsersResponse = dalbelio.GetAllUsers(New VC.GetAllUsersRequest)
+            If ConfigSettings.mSettings.EnableLogdw Then SaveErrorToLogdw("1 GetAllUsers")
+            strUserID = ""
+            For Each user As VC.User In rep.GetAllUsersResult
+                If user.active AndAlso user.login <> "" AndAlso user.login = sPassword Then
+                    strUserID = user.ID
+                    sGroupID = user.SecurityTemplateID.ToString
+                    sServerName = user.username
+                    sDisplayName = user.first_name & " " & user.last_name
+                    Return True
+                End If
+            Next
+            strErrorMessage = "Invalid password"
+            Return True
+        Catch ex As Exception
+            strErrorMessage = ex.Message
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Maps between the POS table (TableName, with its area as section) and the table ID that
+    ''' devices use. Both stay as they are when no table matches.
+    ''' </summary>
+    Private Function ExchangeTable(ByVal bToDevice As Boolean, ByRef strTable As String, ByRef strSection As String, ByRef strErrorMessage As String) As Boolean
+        Try
+            If ConfigSettings.mSettings.EnableLogdw Then SaveErrorToLogdw("0 GetTables")
+            Dim rep As VC.GetTablesResponse = dalbelio.GetTables(New VC.GetTablesRequest(False))
+            If ConfigSettings.mSettings.EnableLogdw Then SaveErrorToLogdw("1 GetTables")
+            For Each table As VC.Table In rep.GetTablesResult
+                If bToDevice Then
+                    If table.TableName = strTable AndAlso table.areaID = strSection Then
+                        strTable = table.ID
+                        Return True
+                    End If
+                ElseIf table.ID = strTable Then
+                    strTable = table.TableName
+                    strSection = table.areaID
+                    Return True
+                End If
+            Next
+            Return False
+        Catch ex As Exception
+            strErrorMessage = ex.Message
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' True while the Brain can't be reached. A client whose channel faulted is made anew.
+    ''' </summary>
+    Private Function ShouldRunApp() As Boolean
+        Try
+            If dalbelio.State = CommunicationState.Faulted Then dalbelio = New VirtualClientClient
+            dalbelio.GetVersion(New VC.GetVersionRequest)
+            Return False
+        Catch ex As Exception
+            Return True
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' True when the service's version is strVersion or later.
+    ''' </summary>
+    Private Function checkVer(ByVal strVersion As String) As Boolean
+        Try
+            Dim rep As VC.GetVersionResponse = dalbelio.GetVersion(New VC.GetVersionRequest)
+            Return New Version(rep.GetVersionResult) >= New Version(strVersion)
+        Catch ex As Exception
+            SaveErrorToLog(ex.Message)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The time of day in text written as "{0:T}" writes it in the current culture, in hours.
+    ''' </summary>
+    Private Function getTime(ByVal strTime As String) As Decimal
+        Return CDec(DateTime.ParseExact(strTime, "T", Globalization.CultureInfo.CurrentCulture).TimeOfDay.TotalHours)
+    End Function
 
 End Class
