@@ -7,7 +7,7 @@ export MONO_IOMAP=all
 packages="${NUGET_PACKAGES:-$HOME/.nuget/packages}"
 out=$(mktemp)
 set +e
-xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
+xvfb-run -a -s "-screen 0 1024x768x24" mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
     tests/lanvaVex.Tests/bin/Debug/net48/lanvaVex.Tests.dll -parallel none 2>&1 | tee "$out"
 rc=${PIPESTATUS[0]}
 set -e

@@ -1,7 +1,7 @@
 -- Basedata: the bridge's local database, as a schema and data script. The README's start makes
 -- BaseData/Basedata.mdb from it with sqlite3.
 CREATE TABLE C_Config (ConfigID TEXT PRIMARY KEY, ConfigValue TEXT);
-INSERT INTO C_Config VALUES ('SchemaNumber', '1');
+INSERT INTO C_Config VALUES ('SchemaNumber', '312');
 INSERT INTO C_Config VALUES ('IsAutoPost', '0');
 
 CREATE TABLE ModifierGroupItem (ItemID TEXT, ModifierGroupID TEXT, DisplayName1 TEXT, DisplayName2 TEXT);
