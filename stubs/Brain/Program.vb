@@ -35,7 +35,7 @@ Public Module Program
 
         Dim service As New BrainService(data, New Printers(printerFolder))
         Dim host As New ServiceHost(service, New Uri(address))
-        host.AddServiceEndpoint(GetType(IBrain), binding, "").Behaviors.Add(New CloseEachConnection())
+        host.AddServiceEndpoint(GetType(IBrain), binding, "")
         Try
             host.Open()
         Catch ex As Exception
@@ -53,38 +53,6 @@ Public Module Program
         forever.WaitOne()
         Return 0
     End Function
-
-    ''' <summary>
-    ''' Answers every call with "Connection: close". Mono's HTTP listener drops a kept-alive
-    ''' connection that the client would otherwise take again for its next call and wait on.
-    ''' </summary>
-    Private Class CloseEachConnection
-        Implements Description.IEndpointBehavior, Dispatcher.IDispatchMessageInspector
-
-        Public Sub ApplyDispatchBehavior(ByVal endpoint As Description.ServiceEndpoint, ByVal endpointDispatcher As Dispatcher.EndpointDispatcher) Implements Description.IEndpointBehavior.ApplyDispatchBehavior
-            endpointDispatcher.DispatchRuntime.MessageInspectors.Add(Me)
-        End Sub
-
-        Public Sub BeforeSendReply(ByRef reply As Channels.Message, ByVal correlationState As Object) Implements Dispatcher.IDispatchMessageInspector.BeforeSendReply
-            If reply Is Nothing Then Return
-            Dim http As New Channels.HttpResponseMessageProperty()
-            http.Headers(Net.HttpResponseHeader.Connection) = "close"
-            reply.Properties(Channels.HttpResponseMessageProperty.Name) = http
-        End Sub
-
-        Public Function AfterReceiveRequest(ByRef request As Channels.Message, ByVal channel As IClientChannel, ByVal instanceContext As InstanceContext) As Object Implements Dispatcher.IDispatchMessageInspector.AfterReceiveRequest
-            Return Nothing
-        End Function
-
-        Public Sub AddBindingParameters(ByVal endpoint As Description.ServiceEndpoint, ByVal bindingParameters As Channels.BindingParameterCollection) Implements Description.IEndpointBehavior.AddBindingParameters
-        End Sub
-
-        Public Sub ApplyClientBehavior(ByVal endpoint As Description.ServiceEndpoint, ByVal clientRuntime As Dispatcher.ClientRuntime) Implements Description.IEndpointBehavior.ApplyClientBehavior
-        End Sub
-
-        Public Sub Validate(ByVal endpoint As Description.ServiceEndpoint) Implements Description.IEndpointBehavior.Validate
-        End Sub
-    End Class
 
     Private Function Setting(ByVal key As String, ByVal fallback As String) As String
         Dim value As String = ConfigurationManager.AppSettings(key)

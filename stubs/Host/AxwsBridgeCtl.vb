@@ -2,7 +2,7 @@
 ' which Mono can't host. It does the control's work itself on 127.0.0.1, at the port that the
 ' appSetting "BridgePort" names (8810 when absent): Start listens; each device connection gets an
 ' index; a request is the text a device sends until it closes its sending side; DataArrival is
-' raised for it on the thread that called Start (the UI thread); ReplyData writes the reply to
+' raised for it on the UI thread; ReplyData writes the reply to
 ' that connection and closes it.
 Imports System.Net
 Imports System.Net.Sockets
@@ -142,7 +142,16 @@ Namespace AxWSBRIDGELib
 
         Private m_ocxState As System.Windows.Forms.AxHost.State
         Private m_bridge As wsBridgeListener
-        Private m_context As SynchronizationContext
+
+        ''' <summary>
+        ''' Under Mono, the service calls that the program makes on the UI thread finish their
+        ''' HTTP reads on the thread's synchronization context, which the waiting call holds: the
+        ''' UI thread runs without one, as the ActiveX host does, and arrivals come through Invoke.
+        ''' </summary>
+        Public Sub New()
+            System.Windows.Forms.WindowsFormsSynchronizationContext.AutoInstall = False
+            SynchronizationContext.SetSynchronizationContext(Nothing)
+        End Sub
 
         Public Property OcxState() As System.Windows.Forms.AxHost.State
             Get
@@ -164,7 +173,7 @@ Namespace AxWSBRIDGELib
         End Sub
 
         Public Function Start() As Short
-            m_context = If(SynchronizationContext.Current, New SynchronizationContext())
+            If Not IsHandleCreated Then CreateHandle()
             Return m_bridge.Start()
         End Function
 
@@ -177,7 +186,7 @@ Namespace AxWSBRIDGELib
         End Function
 
         Private Sub OnBridgeDataArrival(ByVal index As Short, ByVal lengthTotal As Integer, ByVal data As String)
-            m_context.Post(Sub(state) RaiseEvent DataArrival(Me, New _IwsBridgeCtlEvents_DataArrivalEvent(index, lengthTotal, data)), Nothing)
+            BeginInvoke(New Action(Sub() RaiseEvent DataArrival(Me, New _IwsBridgeCtlEvents_DataArrivalEvent(index, lengthTotal, data))))
         End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)

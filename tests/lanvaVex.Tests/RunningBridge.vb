@@ -92,6 +92,14 @@ Public Class RunningBrain
         Address = "http://127.0.0.1:" & port & "/VirtualClient"
         WaitForPort(port)
     End Sub
+
+    ''' <summary>
+    ''' What the stand-in printed on that printer so far.
+    ''' </summary>
+    Public Function Printed(ByVal printer As Integer) As String
+        Dim f As String = Path.Combine(Folder, "printers", "printer" & printer & ".txt")
+        Return If(File.Exists(f), File.ReadAllText(f), "")
+    End Function
 End Class
 
 ''' <summary>
@@ -102,17 +110,17 @@ Public Class RunningBridge
 
     Public ReadOnly Port As Integer
 
-    Public Sub New(ByVal brainAddress As String, Optional ByVal settings As IDictionary(Of String, String) = Nothing)
-        Me.New(FreePort(), brainAddress, settings)
+    Public Sub New(ByVal brainAddress As String, Optional ByVal settings As IDictionary(Of String, String) = Nothing, Optional ByVal basedataSql As String = "")
+        Me.New(FreePort(), brainAddress, settings, basedataSql)
     End Sub
 
-    Private Sub New(ByVal port As Integer, ByVal brainAddress As String, ByVal settings As IDictionary(Of String, String))
-        MyBase.New(Path.Combine("001_lanvaVex", "src", "bin", "Debug", "net48"), "lanvaVex.exe", "", Sub(f) Prepare(f, port, brainAddress, settings))
+    Private Sub New(ByVal port As Integer, ByVal brainAddress As String, ByVal settings As IDictionary(Of String, String), ByVal basedataSql As String)
+        MyBase.New(Path.Combine("001_lanvaVex", "src", "bin", "Debug", "net48"), "lanvaVex.exe", "", Sub(f) Prepare(f, port, brainAddress, settings, basedataSql))
         Me.Port = port
         WaitForPort(port)
     End Sub
 
-    Private Shared Sub Prepare(ByVal folder As String, ByVal port As Integer, ByVal brainAddress As String, ByVal settings As IDictionary(Of String, String))
+    Private Shared Sub Prepare(ByVal folder As String, ByVal port As Integer, ByVal brainAddress As String, ByVal settings As IDictionary(Of String, String), ByVal basedataSql As String)
         Dim config As String = Path.Combine(folder, "lanvaVex.exe.config")
         Dim doc As New XmlDocument
         doc.Load(config)
@@ -137,7 +145,7 @@ Public Class RunningBridge
         doc.Save(config)
 
         Directory.CreateDirectory(Path.Combine(folder, "BaseData"))
-        Sqlite(Path.Combine(folder, "BaseData", "Basedata.mdb"), File.ReadAllText(Path.Combine(RepoRoot, "001_lanvaVex", "src", "BaseData", "Basedata.sql")))
+        Sqlite(Path.Combine(folder, "BaseData", "Basedata.mdb"), File.ReadAllText(Path.Combine(RepoRoot, "001_lanvaVex", "src", "BaseData", "Basedata.sql")) & basedataSql)
     End Sub
 
     ''' <summary>
@@ -182,6 +190,14 @@ Public Class RunningBridge
                 Return r.ReadToEnd()
             End Using
         End Using
+    End Function
+
+    ''' <summary>
+    ''' Waits until the bridge has found the Brain: until then every request is answered
+    ''' "Cannot connect to".
+    ''' </summary>
+    Public Function WaitUntilReady(Optional ByVal seconds As Integer = 60) As Boolean
+        Return WaitFor(Function() Send("<TimeSyncRequest device=""READY""/>").GetAttribute("success") = "Yes", seconds)
     End Function
 
     Public Function Log(ByVal name As String) As String

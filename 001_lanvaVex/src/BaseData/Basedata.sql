@@ -24,3 +24,4 @@ CREATE TABLE PayDef (PayDefID TEXT PRIMARY KEY, SequenceNo INTEGER, DisplayName 
 INSERT INTO PayDef VALUES ('1000', 1, 'Cash', 1, 0, '1');
 INSERT INTO PayDef VALUES ('1001', 2, 'Visa', 2, 1, '2');
 INSERT INTO PayDef VALUES ('1002', 3, 'Gift Card', 3, 0, '3');
+INSERT INTO PayDef VALUES ('1003', 4, 'Card', 2, 2, '2');
