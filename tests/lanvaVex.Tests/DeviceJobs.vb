@@ -184,3 +184,189 @@ Public Class OrderJobsTests
     End Sub
 
 End Class
+
+''' <summary>
+''' Device jobs of part 2: order pay, card payments, printing and posting.
+''' </summary>
+Public Class PayJobsTests
+    Implements IClassFixture(Of BrainAndBridge)
+
+    Private ReadOnly f As BrainAndBridge
+    Private ReadOnly bridge As RunningBridge
+
+    Public Sub New(ByVal fixture As BrainAndBridge)
+        f = fixture
+        bridge = fixture.Bridge
+    End Sub
+
+    ' 12.95 with 8.75 % tax: 1.13, total 14.08.
+    Private Const Burger As String = "<OrderItem flag=""New"" id=""103"" dn1=""Burger"" qty=""1"" seat=""1"" course=""1"" price=""12.95""/>"
+
+    Private Function Pay(ByVal id As String, ByVal payment As String) As XmlElement
+        Return bridge.Send("<CalculateOrderPayRequest device=""PDA1"" emp=""2"" order=""" & id & """>" & payment & "</CalculateOrderPayRequest>")
+    End Function
+
+    Private Function Card(ByVal payflag As String, ByVal value As String, ByVal number As String, ByVal expiry As String) As String
+        Return "<Pay payflag=""" & payflag & """ id=""1001"" value=""" & value & """ ccnumber=""" & number & """ ccexpdate=""" & expiry & """ ccsc=""123""/>"
+    End Function
+
+    <Fact>
+    Public Sub RetrieveOrderPayListsTheTicketFigures()
+        Dim id As String = f.NewOrder("3", Burger)
+        Dim reply = bridge.Send("<RetrieveOrderPayRequest device=""PDA1"" emp=""2"" order=""" & id & """/>")
+        Assert.Equal("RetrieveOrderPayResult", reply.Name)
+        Assert.Equal("Yes", reply.GetAttribute("success"))
+        Assert.Equal(12.95D, BrainAndBridge.Amount(reply, "Subtotal"))
+        Assert.Equal(1.13D, BrainAndBridge.Amount(reply, "Total Taxes"))
+        Assert.Equal(14.08D, BrainAndBridge.Amount(reply, "Total"))
+        Assert.Equal(14.08D, BrainAndBridge.Amount(reply, "AmountDue"))
+
+        reply = bridge.Send("<RetrieveOrderPayRequest device=""PDA1"" emp=""2"" order=""""/>")
+        Assert.Equal("No", reply.GetAttribute("success"))
+    End Sub
+
+    <Fact>
+    Public Sub CashIsAddedAndTakenBack()
+        Dim id As String = f.NewOrder("3", Burger)
+        Dim reply = Pay(id, "<Pay payflag=""Add"" id=""1000"" value=""10.00"" index=""1""/>")
+        Assert.Equal("Yes", reply.GetAttribute("success"))
+        Dim cash As XmlElement = BrainAndBridge.Row(reply, "Cash")
+        Assert.Equal("1000", cash.GetAttribute("id"))
+        Assert.Equal(10D, BrainAndBridge.Amount(reply, "Cash"))
+        Assert.Equal(4.08D, BrainAndBridge.Amount(reply, "AmountDue"))
+
+        Dim order As XmlElement = bridge.Send("<OrderListRequest device=""PDA1"" emp=""2""/>").SelectNodes("Order").Cast(Of XmlElement)().Single(Function(o) o.GetAttribute("id") = id)
+        Assert.Equal(ColorTranslator.ToWin32(Drawing.Color.Orange).ToString, order.GetAttribute("color"))
+
+        reply = Pay(id, "<Pay payflag=""Remove"" id=""1000"" value=""10.00"" index=""" & cash.GetAttribute("index") & """/>")
+        Assert.Equal("Yes", reply.GetAttribute("success"))
+        Assert.Null(BrainAndBridge.Row(reply, "Cash"))
+        Assert.Equal(14.08D, BrainAndBridge.Amount(reply, "AmountDue"))
+    End Sub
+
+    <Fact>
+    Public Sub OverpayingByCardMakesTheExcessATip()
+        Dim id As String = f.NewOrder("3", Burger)
+        Dim reply = Pay(id, "<Pay payflag=""Add"" id=""1003"" value=""20.00"" index=""1""/>")
+        Assert.Equal("Yes", reply.GetAttribute("success"))
+        Assert.Null(BrainAndBridge.Row(reply, "AmountDue"))
+        Assert.Null(BrainAndBridge.Row(reply, "Change"))
+        ' The receipt of that payment shows the 5.92 paid over the 14.08 owed as its tip.
+        Assert.Contains("5.92", TicketText(id))
+    End Sub
+
+    Private Function TicketText(ByVal id As String) As String
+        bridge.Send("<PrintRequest device=""PDA1"" order=""" & id & """ printer=""7""/>")
+        Return f.Brain.Printed(7)
+    End Function
+
+    <Fact>
+    Public Sub CardSaleIsEncryptedSentAndItsSlipsPrinted()
+        Dim id As String = f.NewOrder("3", Burger)
+        Dim before As Integer = CountOf(f.Brain.Printed(1), "Card sale")
+        Dim reply = Pay(id, Card("CreditCardSale", "14.08", "4111111111111111", "1229"))
+        Assert.Equal("Yes", reply.GetAttribute("success"))
+        Dim sale As XmlElement = BrainAndBridge.Row(reply, "Sale")
+        Assert.Equal("0", sale.GetAttribute("ccauthstatus"))
+        Assert.Equal(14.08D, BrainAndBridge.Amount(reply, "Sale"))
+        Assert.Null(BrainAndBridge.Row(reply, "AmountDue"))
+        ' Two slips (CCSaleCopies), printed after the reply.
+        Assert.True(RunningProgram.WaitFor(Function() CountOf(f.Brain.Printed(1), "Card sale") = before + 2, 30))
+    End Sub
+
+    <Fact>
+    Public Sub DeclinedCardsFailWithTheServiceWarning()
+        Dim id As String = f.NewOrder("3", Burger)
+        Dim reply = Pay(id, Card("CreditCardSale", "5.00", "4111111111111112", "1229"))
+        Assert.Equal("No", reply.GetAttribute("success"))
+        Assert.Contains("check digit", reply.GetAttribute("message"))
+
+        reply = Pay(id, Card("CreditCardSale", "5.00", "4111111111111111", "0120"))
+        Assert.Equal("No", reply.GetAttribute("success"))
+        Assert.Contains("expired", reply.GetAttribute("message").ToLower)
+    End Sub
+
+    <Fact>
+    Public Sub PreAuthorisationIsFinalisedWithTheTip()
+        Dim id As String = f.NewOrder("3", Burger)
+        Dim reply = Pay(id, Card("CreditCardPreAuth", "14.08", "4111111111111111", "1229"))
+        Assert.Equal("Yes", reply.GetAttribute("success"))
+        Dim pre As XmlElement = BrainAndBridge.Row(reply, "Pre")
+        Assert.Equal("1", pre.GetAttribute("ccauthstatus"))
+
+        Dim slips As Integer = CountOf(f.Brain.Printed(1), "Tip      ")
+        reply = Pay(id, "<Pay payflag=""CreditCardForce"" id=""1001"" index=""" & pre.GetAttribute("index") & """ value=""14.08"" tips=""2.50""/>")
+        Assert.Equal("Yes", reply.GetAttribute("success"))
+        Assert.Null(BrainAndBridge.Row(reply, "Pre"))
+        Assert.Equal("0", BrainAndBridge.Row(reply, "Sale").GetAttribute("ccauthstatus"))
+        ' The post slip (NeedPrintCCPost) shows the tip.
+        Assert.True(RunningProgram.WaitFor(Function() f.Brain.Printed(1).Contains("2.50"), 30))
+
+        reply = Pay(id, "<Pay payflag=""CreditCardForce"" id=""1001"" index=""999999"" value=""1.00"" tips=""1.00""/>")
+        Assert.Equal("No", reply.GetAttribute("success"))
+    End Sub
+
+    <Fact>
+    Public Sub UnknownPayflagAndEmptyRequestFail()
+        Dim id As String = f.NewOrder("3", Burger)
+        Assert.Equal("No", Pay(id, "<Pay payflag=""Bogus"" id=""1000"" value=""1.00""/>").GetAttribute("success"))
+        Assert.Equal("No", Pay(id, "").GetAttribute("success"))
+    End Sub
+
+    <Fact>
+    Public Sub PrintGivesTheGuestCheckThenTheReceipt()
+        Dim id As String = f.NewOrder("3", Burger)
+        Dim reply = bridge.Send("<PrintRequest device=""PDA1"" order=""" & id & """ printer=""2""/>")
+        Assert.Equal("PrintResult", reply.Name)
+        Assert.Equal("Yes", reply.GetAttribute("success"))
+        Assert.Contains("GUEST CHECK", f.Brain.Printed(2))
+        Assert.DoesNotContain("RECEIPT", f.Brain.Printed(2))
+
+        Pay(id, "<Pay payflag=""Add"" id=""1000"" value=""5.00"" index=""1""/>")
+        Assert.Equal("Yes", bridge.Send("<PrintRequest device=""PDA1"" order=""" & id & """ printer=""2""/>").GetAttribute("success"))
+        Assert.Contains("RECEIPT", f.Brain.Printed(2))
+
+        Assert.Contains("TicketID is empty!", bridge.Send("<PrintRequest device=""PDA1"" order="""" printer=""2""/>").GetAttribute("message"))
+        Assert.Contains("PrinterID is empty!", bridge.Send("<PrintRequest device=""PDA1"" order=""" & id & """ printer=""""/>").GetAttribute("message"))
+    End Sub
+
+    <Fact>
+    Public Sub PostClosesTheTicketAndPrints()
+        Dim id As String = f.NewOrder("3", Burger)
+        Dim reply = bridge.Send("<PostOrderRequest device=""PDA1"" emp=""2"" order=""" & id & """ printer=""3""/>")
+        Assert.Equal("PostOrderResult", reply.Name)
+        Assert.Equal("Yes", reply.GetAttribute("success"))
+        Dim ids = bridge.Send("<OrderListRequest device=""PDA1"" emp=""2""/>").SelectNodes("Order").Cast(Of XmlElement)().Select(Function(o) o.GetAttribute("id"))
+        Assert.DoesNotContain(id, ids)
+        Assert.Contains("Ticket " & id, f.Brain.Printed(3))
+    End Sub
+
+    Private Shared Function CountOf(ByVal text As String, ByVal part As String) As Integer
+        Return (text.Length - text.Replace(part, "").Length) \ part.Length
+    End Function
+
+End Class
+
+''' <summary>
+''' With IsAutoPost on in Basedata, a calculate that leaves nothing owed posts the ticket.
+''' </summary>
+Public Class AutoPostTests
+
+    <Fact>
+    Public Sub PayingInFullPostsTheTicket()
+        Using brain As New RunningBrain(),
+              bridge As New RunningBridge(brain.Address, Nothing, "UPDATE C_Config SET ConfigValue='1' WHERE ConfigID='IsAutoPost';")
+            Assert.True(bridge.WaitUntilReady())
+            Dim id As String = bridge.Send("<SendOrderRequest device=""PDA1"" emp=""2""><Order flag=""New"" emp=""2"" table=""3"" id="""">" &
+                                           "<OrderItem flag=""New"" id=""103"" dn1=""Burger"" qty=""1"" seat=""1"" course=""1"" price=""12.95""/></Order></SendOrderRequest>").GetAttribute("order")
+            Dim reply = bridge.Send("<CalculateOrderPayRequest device=""PDA1"" emp=""2"" order=""" & id & """><Pay payflag=""Add"" id=""1000"" value=""5.00"" index=""1""/></CalculateOrderPayRequest>")
+            Assert.Equal("No", reply.GetAttribute("posted"))
+            reply = bridge.Send("<CalculateOrderPayRequest device=""PDA1"" emp=""2"" order=""" & id & """><Pay payflag=""Add"" id=""1000"" value=""9.08"" index=""2""/></CalculateOrderPayRequest>")
+            Assert.Equal("Yes", reply.GetAttribute("success"))
+            Assert.Equal("Yes", reply.GetAttribute("posted"))
+            Dim ids = bridge.Send("<OrderListRequest device=""PDA1"" emp=""2""/>").SelectNodes("Order").Cast(Of Xml.XmlElement)().Select(Function(o) o.GetAttribute("id"))
+            Assert.DoesNotContain(id, ids)
+        End Using
+    End Sub
+
+End Class
