@@ -745,6 +745,48 @@ Partial Public Class FrmMain
 
 
     Private Sub ConfigurationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfigurationToolStripMenuItem.Click
+        Dim frm As New FrmSettings
+        frm.TBCallConvertDataTimer1.Text = ConfigSettings.mSettings.CallConvertDataTimer.ToString("hh\:mm")
+        frm.TBForceConvertatTime.Text = ConfigSettings.mSettings.ForceConvertatTime.ToString("hh\:mm")
+        frm.TBDeclineConvertFromTime.Text = ConfigSettings.mSettings.DeclineConvertFromTime.ToString("hh\:mm")
+        frm.TBDeclineConvertToTime.Text = ConfigSettings.mSettings.DeclineConvertToTime.ToString("hh\:mm")
+        frm.TBAutoExitTime1.Text = ConfigSettings.mSettings.AutoExitTime.ToString("hh\:mm")
+        frm.EnableLog.Checked = ConfigSettings.mSettings.EnableLog
+        frm.EnableHold.Checked = ConfigSettings.mSettings.EnableHold
+        If frm.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Return
+
+        Try
+            ConfigSettings.mSettings.CallConvertDataTimer = TimeSpan.Parse(frm.TBCallConvertDataTimer1.Text.Trim)
+            ConfigSettings.mSettings.ForceConvertatTime = TimeSpan.Parse(frm.TBForceConvertatTime.Text.Trim)
+            ConfigSettings.mSettings.DeclineConvertFromTime = TimeSpan.Parse(frm.TBDeclineConvertFromTime.Text.Trim)
+            ConfigSettings.mSettings.DeclineConvertToTime = TimeSpan.Parse(frm.TBDeclineConvertToTime.Text.Trim)
+            ConfigSettings.mSettings.AutoExitTime = TimeSpan.Parse(frm.TBAutoExitTime1.Text.Trim)
+            ConfigSettings.mSettings.EnableLog = frm.EnableLog.Checked
+            ConfigSettings.mSettings.EnableHold = frm.EnableHold.Checked
+
+            Dim m_Settings As New Specialized.StringCollection
+            m_Settings.Add("CallConvertDataTimer," & ConfigSettings.mSettings.CallConvertDataTimer.ToString)
+            m_Settings.Add("ForceConvertatTime," & ConfigSettings.mSettings.ForceConvertatTime.ToString)
+            m_Settings.Add("DeclineConvertFromTime," & ConfigSettings.mSettings.DeclineConvertFromTime.ToString)
+            m_Settings.Add("DeclineConvertToTime," & ConfigSettings.mSettings.DeclineConvertToTime.ToString)
+            m_Settings.Add("AutoExitTime," & ConfigSettings.mSettings.AutoExitTime.ToString)
+            m_Settings.Add("EnableLog," & ConfigSettings.mSettings.EnableLog.ToString)
+            m_Settings.Add("EnableHold," & ConfigSettings.mSettings.EnableHold.ToString)
+            ConfigSettings.WriteSetting(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile, m_Settings)
+
+            GEnableDeclineTime = ConfigSettings.mSettings.DeclineConvertFromTime <> ConfigSettings.mSettings.DeclineConvertToTime
+            gDeclineFromTime = CDec(ConfigSettings.mSettings.DeclineConvertFromTime.TotalHours)
+            gDeclineToTime = CDec(ConfigSettings.mSettings.DeclineConvertToTime.TotalHours)
+            OrgInterval = CInt(ConfigSettings.mSettings.CallConvertDataTimer.TotalMilliseconds)
+            AutoConvertTimer.Interval = OrgInterval
+        Catch ex As Exception
+            SaveErrorToLog(ex.Message)
+            MessageBox.Show(ex.Message, "Dalbelio Bridge", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MessageBox.Show(Me.Text & vbCrLf & Label3.Text, "About", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
 

@@ -149,6 +149,8 @@ Namespace AxWSBRIDGELib
         ''' UI thread runs without one, as the ActiveX host does, and arrivals come through Invoke.
         ''' </summary>
         Public Sub New()
+            ' The control has no face: like the ActiveX control, it is invisible at run time.
+            Visible = False
             System.Windows.Forms.WindowsFormsSynchronizationContext.AutoInstall = False
             SynchronizationContext.SetSynchronizationContext(Nothing)
         End Sub

@@ -14,8 +14,13 @@ Public Class StartTests
             Assert.Equal("No", reply.GetAttribute("success"))
             Assert.Contains("Cannot connect to", reply.GetAttribute("message"))
 
-            ' ConvertTimer1 ticks each second; on the eleventh FrmWait asks.
+            ' ConvertTimer1 ticks each second; on the eleventh FrmWait asks. Retry counts again.
             Dim wait As String = Screen.WaitForWindow(bridge, "Error ", 60)
+            Assert.NotEqual("", wait)
+            Screen.Click(wait, 72 + 37, 71 + 11, 349, 121)
+            Assert.True(RunningProgram.WaitFor(Function() Screen.FindWindow(bridge, "Error ") = "", 10))
+            Assert.False(bridge.Process.HasExited)
+            wait = Screen.WaitForWindow(bridge, "Error ", 60)
             Assert.NotEqual("", wait)
             Screen.Click(wait, 182 + 37, 71 + 11, 349, 121)
             Assert.True(bridge.Process.WaitForExit(30000))
