@@ -90,6 +90,13 @@ Public Class OrderJobsTests
     End Sub
 
     <Fact>
+    Public Sub CharactersThatXmlForbidsAreDroppedFromTheRequest()
+        Dim reply = bridge.Send("<UserLoginRequest device=""PDA1"" userpassword=""22" & ChrW(1) & "2" & ChrW(&HB) & "2""/>")
+        Assert.Equal("Yes", reply.GetAttribute("success"))
+        Assert.Equal("2", reply.SelectSingleNode("ServerID").InnerText)
+    End Sub
+
+    <Fact>
     Public Sub NewOrderIsListedRetrievedAndMapsTheDeviceTable()
         ' Device table 4 is the POS table named "10" in area 2.
         Dim id As String = f.NewOrder("4", Burger & HeldTeas)

@@ -123,19 +123,20 @@ Public Class WindowTests
 
     <Fact>
     Public Sub ChangeIntervalTimerShortensTheAutoConvertIntervalInsideItsWindow()
-        ' AutoConvertTimer ticks once an hour, but every half second inside the window, which here
-        ' spans the whole day; a tick lets the next order list run the schema check.
-        For Each inWindow In {True, False}
+        ' AutoConvertTimer ticks once an hour, but every half second inside the interval window;
+        ' a tick lets the next order list run the schema check, unless the decline window holds.
+        For Each c In {(InWindow:=True, Declined:=False), (InWindow:=False, Declined:=False), (InWindow:=True, Declined:=True)}
             Using brain As New RunningBrain(),
                   bridge As New RunningBridge(brain.Address, Settings("CallConvertDataTimer", "01:00:00", "IntervalInWindow", "500",
-                                                                      "IntervalFromTime", "00:00:00", "IntervalToTime", If(inWindow, "23:59:59", "00:00:00")))
+                                                                      "IntervalFromTime", "00:00:00", "IntervalToTime", If(c.InWindow, "23:59:59", "00:00:00"),
+                                                                      "DeclineConvertFromTime", "00:00:00", "DeclineConvertToTime", If(c.Declined, "23:59:59", "00:00:00")))
                 Assert.True(bridge.WaitUntilReady())
                 bridge.Basedata("UPDATE C_Config SET ConfigValue='1' WHERE ConfigID='SchemaNumber';")
                 ' ChangeIntervalTimer ticks every ten seconds.
                 Threading.Thread.Sleep(12000)
                 bridge.Send("<OrderListRequest device=""PDA1"" emp=""2""/>")
                 Dim converted = RunningProgram.WaitFor(Function() bridge.Basedata("SELECT ConfigValue FROM C_Config WHERE ConfigID='SchemaNumber'") = "312", 15)
-                Assert.Equal(inWindow, converted)
+                Assert.Equal(c.InWindow And Not c.Declined, converted)
             End Using
         Next
     End Sub
