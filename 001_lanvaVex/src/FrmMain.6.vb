@@ -773,12 +773,7 @@ Partial Public Class FrmMain
             m_Settings.Add("EnableLog," & ConfigSettings.mSettings.EnableLog.ToString)
             m_Settings.Add("EnableHold," & ConfigSettings.mSettings.EnableHold.ToString)
             ConfigSettings.WriteSetting(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile, m_Settings)
-
-            GEnableDeclineTime = ConfigSettings.mSettings.DeclineConvertFromTime <> ConfigSettings.mSettings.DeclineConvertToTime
-            gDeclineFromTime = CDec(ConfigSettings.mSettings.DeclineConvertFromTime.TotalHours)
-            gDeclineToTime = CDec(ConfigSettings.mSettings.DeclineConvertToTime.TotalHours)
-            OrgInterval = CInt(ConfigSettings.mSettings.CallConvertDataTimer.TotalMilliseconds)
-            AutoConvertTimer.Interval = OrgInterval
+            ApplyConvertSettings()
         Catch ex As Exception
             SaveErrorToLog(ex.Message)
             MessageBox.Show(ex.Message, "Dalbelio Bridge", MessageBoxButtons.OK, MessageBoxIcon.Error)

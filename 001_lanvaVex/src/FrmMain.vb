@@ -498,9 +498,6 @@ Partial Public Class FrmMain
             gIntervalToTime = CDec(ReadSetting("IntervalToTime", TimeSpan.Zero).TotalHours)
             ChangeIntervalTimer.Tag = ReadSetting("IntervalInWindow", 0)
 
-            GEnableDeclineTime = ConfigSettings.mSettings.DeclineConvertFromTime <> ConfigSettings.mSettings.DeclineConvertToTime
-            gDeclineFromTime = CDec(ConfigSettings.mSettings.DeclineConvertFromTime.TotalHours)
-            gDeclineToTime = CDec(ConfigSettings.mSettings.DeclineConvertToTime.TotalHours)
         Catch ex As Exception
             SaveErrorToLog(ex.Message)
         End Try
@@ -541,19 +538,29 @@ Partial Public Class FrmMain
         End Try
 
         Try
-            AutoConvertTimer.Interval = CInt(ConfigSettings.mSettings.CallConvertDataTimer.TotalMilliseconds)
+            ApplyConvertSettings()
             AutoConvertTimer.Tag = 0
             AutoConvertTimer.Enabled = True
         Catch ex As Exception
             SaveErrorToLog(ex.Message)
         End Try
-        OrgInterval = AutoConvertTimer.Interval
         CheckTimer.Enabled = ConfigSettings.mSettings.EnableForceCall
         ConvertTimer1.Tag = 0
         ConvertTimer1.Enabled = True
         ChangeIntervalTimer.Enabled = gIntervalFromTime <> gIntervalToTime
         gEnableKick = True
         m_bRunning = True
+    End Sub
+
+    ''' <summary>
+    ''' Takes mSettings' convert interval and decline window into the timer and fields that use them.
+    ''' </summary>
+    Private Sub ApplyConvertSettings()
+        GEnableDeclineTime = ConfigSettings.mSettings.DeclineConvertFromTime <> ConfigSettings.mSettings.DeclineConvertToTime
+        gDeclineFromTime = CDec(ConfigSettings.mSettings.DeclineConvertFromTime.TotalHours)
+        gDeclineToTime = CDec(ConfigSettings.mSettings.DeclineConvertToTime.TotalHours)
+        AutoConvertTimer.Interval = CInt(ConfigSettings.mSettings.CallConvertDataTimer.TotalMilliseconds)
+        OrgInterval = AutoConvertTimer.Interval
     End Sub
 
     ''' <summary>

@@ -37,11 +37,14 @@ Public Module Screen
     ''' designHeight; Mono scales forms to its font, so the point is scaled to the window's size.
     ''' </summary>
     Public Sub Click(ByVal window As String, ByVal x As Integer, ByVal y As Integer, ByVal designWidth As Integer, ByVal designHeight As Integer)
-        Dim size As String() = Xdotool("getwindowgeometry --shell " & window).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
-        Dim width As Integer = CInt(size.First(Function(l) l.StartsWith("WIDTH=")).Substring(6))
-        Dim height As Integer = CInt(size.First(Function(l) l.StartsWith("HEIGHT=")).Substring(7))
-        ClickAt(window, x * width \ designWidth, y * height \ designHeight)
+        Dim size As Size = SizeOf(window)
+        ClickAt(window, x * size.Width \ designWidth, y * size.Height \ designHeight)
     End Sub
+
+    Public Function SizeOf(ByVal window As String) As Size
+        Dim lines As String() = Xdotool("getwindowgeometry --shell " & window).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return New Size(CInt(lines.First(Function(l) l.StartsWith("WIDTH=")).Substring(6)), CInt(lines.First(Function(l) l.StartsWith("HEIGHT=")).Substring(7)))
+    End Function
 
     ''' <summary>
     ''' Clicks the window at x, y pixels, pressing and releasing as a hand does.

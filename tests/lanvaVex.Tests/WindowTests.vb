@@ -24,17 +24,13 @@ Public Class WindowTests
     ''' FrmSettings, titled "Settings" like the menu strip: the taller of the two.
     ''' </summary>
     Private Shared Function SettingsDialog(ByVal bridge As RunningBridge) As String
-        Dim found As String = ""
+        Dim found As String = Nothing
         RunningProgram.WaitFor(Function()
-                                   For Each w In Screen.Xdotool("search --onlyvisible --pid " & bridge.Process.Id & " --name ""^Settings$""").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
-                                       If CInt(Screen.Xdotool("getwindowgeometry --shell " & w).Split({vbLf}, StringSplitOptions.None).First(Function(l) l.StartsWith("HEIGHT=")).Substring(7)) > 100 Then
-                                           found = w
-                                           Return True
-                                       End If
-                                   Next
-                                   Return False
+                                   found = Screen.Xdotool("search --onlyvisible --pid " & bridge.Process.Id & " --name ""^Settings$""").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).
+                                       FirstOrDefault(Function(w) Screen.SizeOf(w).Height > 100)
+                                   Return found IsNot Nothing
                                End Function, 30)
-        Return found
+        Return If(found, "")
     End Function
 
     ''' <summary>
