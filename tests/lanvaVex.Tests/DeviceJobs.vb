@@ -106,6 +106,8 @@ Public Class OrderJobsTests
         Assert.Equal("4", order.GetAttribute("table"))
         ' 12.95 + 1.50 bacon + 2 x 2.75, with 8.75 % tax.
         Assert.Equal("21.70", order.GetAttribute("total"))
+        ' Another employee's list leaves it out.
+        Assert.DoesNotContain(id, bridge.Send("<OrderListRequest device=""PDA1"" emp=""1""/>").SelectNodes("Order").Cast(Of XmlElement)().Select(Function(o) o.GetAttribute("id")))
 
         Dim retrieved As XmlElement = CType(bridge.Send("<RetrieveOrderRequest device=""PDA1"" emp=""2"" order=""" & id & """/>").SelectSingleNode("Order"), XmlElement)
         Assert.Equal("4", retrieved.GetAttribute("table"))
