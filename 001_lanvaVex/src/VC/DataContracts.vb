@@ -58,19 +58,6 @@ Namespace VC
      System.Diagnostics.DebuggerStepThroughAttribute(), _
      System.Runtime.Serialization.DataContractAttribute(Name:="DOLOChoice", [Namespace]:="http://schemas.datacontract.org/2004/07/Dalbelio.API.v01")> _
     Public Class DOLOChoice
-        Implements System.Runtime.Serialization.IExtensibleDataObject
-
-        <System.NonSerializedAttribute()> _
-        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
-
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
-            Get
-                Return Me.extensionDataField
-            End Get
-            Set(ByVal value As System.Runtime.Serialization.ExtensionDataObject)
-                Me.extensionDataField = value
-            End Set
-        End Property
     End Class
 
     <System.SerializableAttribute(), _
@@ -78,19 +65,6 @@ Namespace VC
      System.Diagnostics.DebuggerStepThroughAttribute(), _
      System.Runtime.Serialization.DataContractAttribute(Name:="DOLOItem", [Namespace]:="http://schemas.datacontract.org/2004/07/Dalbelio.API.v01")> _
     Public Class DOLOItem
-        Implements System.Runtime.Serialization.IExtensibleDataObject
-
-        <System.NonSerializedAttribute()> _
-        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
-
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
-            Get
-                Return Me.extensionDataField
-            End Get
-            Set(ByVal value As System.Runtime.Serialization.ExtensionDataObject)
-                Me.extensionDataField = value
-            End Set
-        End Property
     End Class
 
     <System.SerializableAttribute(), _
@@ -98,19 +72,6 @@ Namespace VC
      System.Diagnostics.DebuggerStepThroughAttribute(), _
      System.Runtime.Serialization.DataContractAttribute(Name:="DOLOScreenCategory", [Namespace]:="http://schemas.datacontract.org/2004/07/Dalbelio.API.v01")> _
     Public Class DOLOScreenCategory
-        Implements System.Runtime.Serialization.IExtensibleDataObject
-
-        <System.NonSerializedAttribute()> _
-        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
-
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
-            Get
-                Return Me.extensionDataField
-            End Get
-            Set(ByVal value As System.Runtime.Serialization.ExtensionDataObject)
-                Me.extensionDataField = value
-            End Set
-        End Property
     End Class
 
     <System.SerializableAttribute(), _
@@ -118,19 +79,6 @@ Namespace VC
      System.Diagnostics.DebuggerStepThroughAttribute(), _
      System.Runtime.Serialization.DataContractAttribute(Name:="wsDwProperty", [Namespace]:="http://schemas.datacontract.org/2004/07/Dalbelio.API.v01")> _
     Public Class wsDwProperty
-        Implements System.Runtime.Serialization.IExtensibleDataObject
-
-        <System.NonSerializedAttribute()> _
-        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
-
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
-            Get
-                Return Me.extensionDataField
-            End Get
-            Set(ByVal value As System.Runtime.Serialization.ExtensionDataObject)
-                Me.extensionDataField = value
-            End Set
-        End Property
     End Class
 
     <System.SerializableAttribute(), _
@@ -138,19 +86,6 @@ Namespace VC
      System.Diagnostics.DebuggerStepThroughAttribute(), _
      System.Runtime.Serialization.DataContractAttribute(Name:="wsDwPropertySubcategory", [Namespace]:="http://schemas.datacontract.org/2004/07/Dalbelio.API.v01")> _
     Public Class wsDwPropertySubcategory
-        Implements System.Runtime.Serialization.IExtensibleDataObject
-
-        <System.NonSerializedAttribute()> _
-        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
-
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
-            Get
-                Return Me.extensionDataField
-            End Get
-            Set(ByVal value As System.Runtime.Serialization.ExtensionDataObject)
-                Me.extensionDataField = value
-            End Set
-        End Property
     End Class
 
     <System.SerializableAttribute(), _
@@ -158,19 +93,6 @@ Namespace VC
      System.Diagnostics.DebuggerStepThroughAttribute(), _
      System.Runtime.Serialization.DataContractAttribute(Name:="wsDatabaseConnectionInfo", [Namespace]:="http://schemas.datacontract.org/2004/07/Dalbelio.API.v01")> _
     Public Class wsDatabaseConnectionInfo
-        Implements System.Runtime.Serialization.IExtensibleDataObject
-
-        <System.NonSerializedAttribute()> _
-        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
-
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
-            Get
-                Return Me.extensionDataField
-            End Get
-            Set(ByVal value As System.Runtime.Serialization.ExtensionDataObject)
-                Me.extensionDataField = value
-            End Set
-        End Property
     End Class
 
     <System.SerializableAttribute(), _
@@ -178,19 +100,6 @@ Namespace VC
      System.Diagnostics.DebuggerStepThroughAttribute(), _
      System.Runtime.Serialization.DataContractAttribute(Name:="wsPrintJob", [Namespace]:="http://schemas.datacontract.org/2004/07/Dalbelio.API.v01")> _
     Public Class wsPrintJob
-        Implements System.Runtime.Serialization.IExtensibleDataObject
-
-        <System.NonSerializedAttribute()> _
-        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
-
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
-            Get
-                Return Me.extensionDataField
-            End Get
-            Set(ByVal value As System.Runtime.Serialization.ExtensionDataObject)
-                Me.extensionDataField = value
-            End Set
-        End Property
     End Class
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"), _
