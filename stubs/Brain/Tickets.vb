@@ -11,11 +11,7 @@ Public Class BrainTicketChoice
 
     ''' <summary>This choice's price plus the prices of every choice under it.</summary>
     Public Function TotalPrice() As Decimal
-        Dim sum As Decimal = Price
-        For Each cat In Categories
-            sum += cat.TotalPrice()
-        Next
-        Return sum
+        Return Price + Categories.Sum(Function(cat) cat.TotalPrice())
     End Function
 End Class
 
@@ -25,11 +21,7 @@ Public Class BrainTicketChoiceCategory
     Public Choices As New List(Of BrainTicketChoice)
 
     Public Function TotalPrice() As Decimal
-        Dim sum As Decimal = 0D
-        For Each c In Choices
-            sum += c.TotalPrice()
-        Next
-        Return sum
+        Return Choices.Sum(Function(c) c.TotalPrice())
     End Function
 End Class
 
@@ -50,11 +42,7 @@ Public Class BrainTicketItem
 
     ''' <summary>The price of one with all its choices.</summary>
     Public Function UnitPrice() As Decimal
-        Dim sum As Decimal = Price
-        For Each cat In Categories
-            sum += cat.TotalPrice()
-        Next
-        Return sum
+        Return Price + Categories.Sum(Function(cat) cat.TotalPrice())
     End Function
 
     Public Function LineTotal() As Decimal
