@@ -127,7 +127,26 @@ namespace WSBRIDGELib
 
         public void Dispose()
         {
-            this.Finalize();
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (m_ConnectionPoint != null)
+                {
+                    int tmpCount = m_aEventSinkHelpers.Count;
+                    for (int tmpIndex = 0; tmpIndex < tmpCount; tmpIndex++)
+                    {
+                        _IwsBridgeCtlEvents_SinkHelper tmpSink = (_IwsBridgeCtlEvents_SinkHelper)m_aEventSinkHelpers[tmpIndex];
+                        m_ConnectionPoint.Unadvise(tmpSink.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
             System.GC.SuppressFinalize(this);
         }
     }

@@ -17,33 +17,4 @@ namespace WSBRIDGELib
     {
         public virtual extern event _IwsBridgeCtlEvents_DataArrivalEventHandler DataArrival;
     }
-
-    internal sealed partial class _IwsBridgeCtlEvents_EventProvider
-    {
-        // Detaches every sink still advised and lets go of the connection point.
-        public void Finalize()
-        {
-            System.Threading.Monitor.Enter(this);
-            try
-            {
-                if (m_ConnectionPoint != null)
-                {
-                    foreach (_IwsBridgeCtlEvents_SinkHelper tmpSink in m_aEventSinkHelpers)
-                    {
-                        m_ConnectionPoint.Unadvise(tmpSink.m_dwCookie);
-                    }
-                    Marshal.ReleaseComObject(m_ConnectionPoint);
-                    m_ConnectionPoint = null;
-                    m_aEventSinkHelpers = null;
-                }
-            }
-            catch (System.Exception)
-            {
-            }
-            finally
-            {
-                System.Threading.Monitor.Exit(this);
-            }
-        }
-    }
 }
