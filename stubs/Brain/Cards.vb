@@ -1,5 +1,5 @@
 ' Stand-in for the Dalbelio point-of-sale service (the "Brain"), not the real one.
-' Card reading: the inverse of lanvaVex's GetEncryptedCard (FrmMain.3.vb). The program sends
+' Card reading: the inverse of lanvaVex's GetEncryptedCard (FrmMain.RetrieveAndPay.vb). The program sends
 '   <encrypted key="BASE64(RSA-PKCS#1 v1.5 (24-byte Triple DES key + 8-byte IV))">BASE64(3DES-CBC(Card XML))</encrypted>
 ' where the Card XML (namespace http://schemas.datacontract.org/2004/07/Dalbelio) holds CVV,
 ' CardNumber, ExpMonth, ExpYear (two digits) and AvrZip, encoded with Encoding.Default.
