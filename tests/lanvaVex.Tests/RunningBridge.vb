@@ -115,7 +115,7 @@ Public Class RunningBridge
     End Sub
 
     Private Sub New(ByVal port As Integer, ByVal brainAddress As String, ByVal settings As IDictionary(Of String, String), ByVal basedataSql As String)
-        MyBase.New(Path.Combine("001_lanvaVex", "src", "bin", "Debug", "net48"), "lanvaVex.exe", "", Sub(f) Prepare(f, port, brainAddress, settings, basedataSql))
+        MyBase.New(Path.Combine("lanvaVex", "bin", "Debug", "net48"), "lanvaVex.exe", "", Sub(f) Prepare(f, port, brainAddress, settings, basedataSql))
         Me.Port = port
         WaitForPort(port)
     End Sub
@@ -145,7 +145,7 @@ Public Class RunningBridge
         doc.Save(config)
 
         Directory.CreateDirectory(Path.Combine(folder, "BaseData"))
-        Sqlite(Path.Combine(folder, "BaseData", "Basedata.mdb"), File.ReadAllText(Path.Combine(RepoRoot, "001_lanvaVex", "src", "BaseData", "Basedata.sql")) & basedataSql)
+        Sqlite(Path.Combine(folder, "BaseData", "Basedata.mdb"), File.ReadAllText(Path.Combine(RepoRoot, "lanvaVex", "BaseData", "Basedata.sql")) & basedataSql)
     End Sub
 
     ''' <summary>
