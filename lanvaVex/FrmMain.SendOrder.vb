@@ -243,7 +243,7 @@ Partial Public Class FrmMain
                         Dim vNum As Integer = 0
                         For Each va In myValue_array
                             iValueArray(vNum) = WSConvert.ToInt32(va)
-                            vNum = CInt(vNum + 1)
+                            vNum = vNum + 1
                         Next
 
                         ' The employee here is the order's emp attribute, not strSourceEmpID, and
@@ -596,7 +596,7 @@ Partial Public Class FrmMain
                         Dim vNum As Integer = 0
                         For Each va In myValue_array
                             iValueArray(vNum) = WSConvert.ToInt32(va)
-                            vNum = CInt(vNum + 1)
+                            vNum = vNum + 1
                         Next
 
                         Dim request_ReleaseHeldItems As _
