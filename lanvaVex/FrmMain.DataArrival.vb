@@ -19,6 +19,7 @@ Partial Public Class FrmMain
         Dim strDescMessage As String = ""
 
         Dim bSendMessage As Boolean = False
+        Dim bReplied As Boolean = False
         GCopies = 0
         GTransactionID = 0
         GCreditSlipPrintid = GPrintID
@@ -73,6 +74,7 @@ Partial Public Class FrmMain
                 SaveMessageToLog(strDescMessage, e.index)
             End If
             AxwsBridgeCtl1.ReplyData(e.index, strDescMessage)
+            bReplied = True
             Me.Invoke(Me.m_methodOut)
 
             If GCopies > 0 Then
@@ -111,6 +113,7 @@ Partial Public Class FrmMain
 
 
                     If err <> "" Then
+                        SaveErrorToLog(err)
                         Exit For
                     End If
                 Next
@@ -155,9 +158,21 @@ Partial Public Class FrmMain
             '-------------------------------------------------------
         Catch ex As Exception
             If ex.InnerException IsNot Nothing Then
-                MessageBox.Show(ex.InnerException.ToString)
+                SaveErrorToLog(ex.InnerException.ToString)
             Else
-                MessageBox.Show(ex.ToString)
+                SaveErrorToLog(ex.ToString)
+            End If
+            If Not bReplied Then
+                Try
+                    AxwsBridgeCtl1.ReplyData(e.index, CreateGeneralReturn(False, If(strRequestName = "", "Result", strRequestName.Replace("Request", "Result")), strSourceDevice, ex.Message))
+                Catch ex2 As Exception
+                    SaveErrorToLog(ex2.Message)
+                End Try
+                Try
+                    Me.Invoke(Me.m_methodOut)
+                Catch ex3 As Exception
+                    SaveErrorToLog(ex3.Message)
+                End Try
             End If
         Finally
 

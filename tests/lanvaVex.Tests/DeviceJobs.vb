@@ -177,11 +177,13 @@ Public Class OrderJobsTests
     End Sub
 
     <Fact>
-    Public Sub UnknownRequestIsNotSupported()
+    Public Sub UnknownOrMalformedRequestFails()
         Dim reply = bridge.Send("<FooRequest device=""PDA1""/>")
         Assert.Equal("FooResult", reply.Name)
         Assert.Equal("No", reply.GetAttribute("success"))
         Assert.Contains("Does not support [FooRequest]", reply.GetAttribute("message"))
+
+        Assert.Equal("No", bridge.Send("<UserLoginRequest device=""PDA1""").GetAttribute("success"))
     End Sub
 
     <Fact>
