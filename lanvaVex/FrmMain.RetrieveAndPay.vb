@@ -182,9 +182,9 @@ Partial Public Class FrmMain
                                 End If
                                 element_Order.AppendChild(element_Item)
                             Next
-                            element_ROChild.AppendChild(element_Order)
                         Next
                     End If
+                    element_ROChild.AppendChild(element_Order)
                 Next
                 document.AppendChild(element_ROChild)
             Next
@@ -278,7 +278,7 @@ Partial Public Class FrmMain
             Try
                 encryptedKey = rsa.Encrypt(tripleDESKeys, False)
             Catch ex As Exception
-                encryptedKey = Nothing
+                Throw
             End Try
             'The encrypted keys in Base64
             encryptedKeyB64 = Convert.ToBase64String(encryptedKey)
@@ -288,7 +288,7 @@ Partial Public Class FrmMain
 
             Return payload
         Catch ex As Exception
-            Return ex.Message
+            Throw
         End Try
     End Function
 
