@@ -48,6 +48,7 @@ Partial Public Class FrmMain
         End Try
 
         If b_success Then
+            Try
             ' CheckPrintTypefromDWPayment always returns True, so only iPrintMode decides what
             ' gets printed.
             If CheckPrintTypefromDWPayment(iTransactionID, strErrorMessage, iMode, iPrintMode) Then
@@ -59,6 +60,10 @@ Partial Public Class FrmMain
                     b_success = GetPrintReceipt(iMode, iPrinterID, strErrorMessage)
                 End If
             End If
+            Catch ex_Error
+                b_success = False
+                strErrorMessage = ex_Error.Message
+            End Try
         End If
 
         Return CreateGeneralReturn(b_success, "PrintResult", strSourceDevice, strErrorMessage)

@@ -339,6 +339,7 @@ Public Class PayJobsTests
 
         Assert.Contains("TicketID is empty!", bridge.Send("<PrintRequest device=""PDA1"" order="""" printer=""2""/>").GetAttribute("message"))
         Assert.Contains("PrinterID is empty!", bridge.Send("<PrintRequest device=""PDA1"" order=""" & id & """ printer=""""/>").GetAttribute("message"))
+        Assert.Contains("Ticket 99999 not found", bridge.Send("<PrintRequest device=""PDA1"" order=""99999"" printer=""2""/>").GetAttribute("message"))
     End Sub
 
     <Fact>
