@@ -83,6 +83,9 @@ Partial Public Class FrmMain
 
                     strVIPID = GetMyAttribute(node_1.Attributes("vipid"))
 
+                    menu_items.Clear()
+                    myValue_array.Clear()
+
                     Try
                         ' Only "New" and "Modified" go on to build a ticket. "NoChange" succeeds
                         ' at once with the order id, and "Append" or any other flag fails. An
@@ -126,8 +129,6 @@ Partial Public Class FrmMain
                         ticket.SectionID = WSConvert.ToInt32(strSectionID)
                     End If
 
-                    ticket.CustomerID = 0
-
                     'ExpectedTime
                     ticket.ExpectedTime = Now()
 
@@ -145,11 +146,10 @@ Partial Public Class FrmMain
 
                             Try
                                 ' CInt throws on a missing or non-numeric seat. The error is
-                                ' swallowed, and item_seat then keeps the value from the previous
-                                ' OrderItem (0 for the first one).
+                                ' swallowed, and item_seat is then 0.
                                 item_seat = CInt(GetMyAttribute(node_2.Attributes("seat")))
                             Catch ex As Exception
-
+                                item_seat = 0
                             End Try
 
                             ' Only items already on the ticket with action "D" are collected for
@@ -439,6 +439,9 @@ Partial Public Class FrmMain
 
                     strVIPID = GetMyAttribute(node_1.Attributes("vipid"))
 
+                    menu_items.Clear()
+                    myValue_array.Clear()
+
                     Try
                         Select Case strNewFlag
                             Case "New" 'new ticket
@@ -476,8 +479,6 @@ Partial Public Class FrmMain
                         ticket.SectionID = WSConvert.ToInt32(strSectionID)
                     End If
 
-                    ticket.CustomerID = 0
-
                     'ExpectedTime
                     ticket.ExpectedTime = Now()
 
@@ -496,7 +497,7 @@ Partial Public Class FrmMain
                             Try
                                 item_seat = CInt(GetMyAttribute(node_2.Attributes("seat")))
                             Catch ex As Exception
-
+                                item_seat = 0
                             End Try
 
                             If strNewItemFlag = "Modified" And strNewProcessFlag = "D" Then
@@ -737,10 +738,9 @@ Partial Public Class FrmMain
         Dim myDate As Date = Now()
         Dim myDates As String() = {myDate.Month, "/", myDate.Day, "/", myDate.Year, " ", DefDate.ToString}
         ' The text is built as month/day/year followed by the TimeSpan, for example month 3, day 5
-        ' and 14:30 give "3/5/<year> 14:30:00". It is then converted to Date by implicit
-        ' conversion, which parses using the current culture, so a day-first culture reads month
-        ' and day the other way round.
-        GetmyDate = String.Concat(myDates)
+        ' and 14:30 give "3/5/<year> 14:30:00". It is then parsed to Date with the invariant
+        ' culture, which reads the month first.
+        GetmyDate = Date.Parse(String.Concat(myDates), Globalization.CultureInfo.InvariantCulture)
     End Function
 
 

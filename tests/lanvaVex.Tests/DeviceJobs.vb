@@ -125,6 +125,11 @@ Public Class OrderJobsTests
 
         Dim byTable = bridge.Send("<RetrieveOrderRequest device=""PDA1"" emp=""2"" table=""4""/>")
         Assert.True(byTable.SelectNodes("Order").Cast(Of XmlElement)().Any(Function(o) o.GetAttribute("id") = id), byTable.OuterXml)
+
+        ' Two orders in one request: the second ticket holds only its own items.
+        Dim second As String = bridge.Send("<SendOrderRequest device=""PDA1"" emp=""2""><Order flag=""New"" emp=""2"" table=""1"" id="""">" & Burger & "</Order>" &
+                                           "<Order flag=""New"" emp=""2"" table=""3"" id="""">" & HeldTeas & "</Order></SendOrderRequest>").GetAttribute("order")
+        Assert.Equal({"Iced Tea"}, bridge.Send("<RetrieveOrderRequest device=""PDA1"" emp=""2"" order=""" & second & """/>").SelectNodes("Order/OrderItem").Cast(Of XmlElement)().Select(Function(i) i.GetAttribute("dn1")).ToArray())
     End Sub
 
     <Fact>
