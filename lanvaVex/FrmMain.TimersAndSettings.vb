@@ -374,7 +374,7 @@ Public Class ConfigSettings
 
                     ' A key repeated in m_Settings ends with its last value, because the element
                     ' added for the first occurrence is found by this lookup the next time.
-                    elem = fileNode.SelectSingleNode(String.Format("//add[@key='{0}']", key))
+                    elem = fileNode.SelectSingleNode(String.Format("add[@key='{0}']", key))
 
 
                     If Not (elem Is Nothing) Then
@@ -415,7 +415,7 @@ Public Class ConfigSettings
             If fileNode Is Nothing Then
                 Throw New InvalidOperationException("appSettings section not found in config file.")
             End If
-            fileNode.RemoveChild(fileNode.SelectSingleNode(String.Format("//add[@key='{0}']", key)))
+            fileNode.RemoveChild(fileNode.SelectSingleNode(String.Format("add[@key='{0}']", key)))
             doc.Save(mfileName)
         Catch e As NullReferenceException
             Throw New Exception(String.Format("The key {0} does not exist.", key), e)
