@@ -385,15 +385,17 @@ Partial Public Class FrmMain
 
             Return True
         Catch ex As Exception
+            strErrorMessage = ex.Message
             Return False
         Finally
-            m_readerSelect.Close()
+            If m_readerSelect IsNot Nothing Then m_readerSelect.Close()
         End Try
     End Function
 
     ''' <summary>
     ''' Copies the file to a ".ARCHIVED " backup, moves the original to a temp folder, and compacts
-    ''' it back to its original path as a Jet 4 database (Engine Type=5); exceptions are swallowed.
+    ''' it back to its original path as a Jet 4 database (Engine Type=5); on an exception the original
+    ''' is moved back if it is missing and False is returned.
     ''' </summary>
     Private Function CompactAndRepair(ByVal DB As String) As Boolean
         Try
@@ -406,11 +408,11 @@ Partial Public Class FrmMain
                 FileCopy(DB, DB & ".ARCHIVED ")
 
                 ' MkDir throws when the folder already exists, so it is removed and created again;
-                ' RmDir only removes an empty folder.
+                ' the folder is removed together with anything left in it.
                 Try
                     MkDir("C:\pst-temp")
                 Catch
-                    RmDir("C:\pst-temp")
+                    Directory.Delete("C:\pst-temp", True)
                     MkDir("C:\pst-temp")
                 End Try
                 ' The file must not be open; the caller closes the connection before calling.
@@ -421,8 +423,11 @@ Partial Public Class FrmMain
                 jro1.CompactDatabase("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & "C:\pst-temp\tmp.mdb", "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DB & ";Jet OLEDB:Engine Type=5")
                 Kill("C:\pst-temp\tmp.mdb")
                 RmDir("C:\pst-temp\")
+                Return True
 
             Catch ex As Exception
+                If Not File.Exists(DB) AndAlso File.Exists("C:\pst-temp\tmp.mdb") Then Rename("C:\pst-temp\tmp.mdb", DB)
+                Return False
             End Try
         Finally
 
