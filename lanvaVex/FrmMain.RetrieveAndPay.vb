@@ -275,11 +275,7 @@ Partial Public Class FrmMain
             'The RSA key that we got back from GetPublicKey()
             rsa.FromXmlString(myPub)
             'Try to encrypt it and add it to the response           
-            Try
-                encryptedKey = rsa.Encrypt(tripleDESKeys, False)
-            Catch ex As Exception
-                Throw
-            End Try
+            encryptedKey = rsa.Encrypt(tripleDESKeys, False)
             'The encrypted keys in Base64
             encryptedKeyB64 = Convert.ToBase64String(encryptedKey)
             'Get the resulting TripleDes and RSA encrypted string
