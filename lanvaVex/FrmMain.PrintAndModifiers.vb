@@ -49,17 +49,17 @@ Partial Public Class FrmMain
 
         If b_success Then
             Try
-            ' CheckPrintTypefromDWPayment always returns True, so only iPrintMode decides what
-            ' gets printed.
-            If CheckPrintTypefromDWPayment(iTransactionID, strErrorMessage, iMode, iPrintMode) Then
-                If iPrintMode = 0 Then
-                    b_success = GetPrint(iTransactionID, iPrinterID, strErrorMessage)
-                Else
-                    ' iMode holds the highest payment ID, which is sent as the transaction to
-                    ' print a receipt for.
-                    b_success = GetPrintReceipt(iMode, iPrinterID, strErrorMessage)
+                ' CheckPrintTypefromDWPayment always returns True, so only iPrintMode decides what
+                ' gets printed.
+                If CheckPrintTypefromDWPayment(iTransactionID, strErrorMessage, iMode, iPrintMode) Then
+                    If iPrintMode = 0 Then
+                        b_success = GetPrint(iTransactionID, iPrinterID, strErrorMessage)
+                    Else
+                        ' iMode holds the highest payment ID, which is sent as the transaction to
+                        ' print a receipt for.
+                        b_success = GetPrintReceipt(iMode, iPrinterID, strErrorMessage)
+                    End If
                 End If
-            End If
             Catch ex_Error
                 b_success = False
                 strErrorMessage = ex_Error.Message
