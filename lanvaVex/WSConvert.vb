@@ -10,7 +10,7 @@ Public Class WSConvert
         Return Convert.ToSingle(str)
     End Function
 
-    Public Shared Function ToBoolean(ByVal str As String) As Single
+    Public Shared Function ToBoolean(ByVal str As String) As Boolean
         ' Only exactly "1" is true.
         If str = "1" Then
             Return True

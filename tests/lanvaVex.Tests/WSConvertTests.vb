@@ -21,8 +21,8 @@ Public Class WSConvertTests
 
     <Fact>
     Public Sub OnlyOneIsTrue()
-        Assert.Equal(CSng(-1), WSConvert.ToBoolean("1"))
-        Assert.Equal(0.0F, WSConvert.ToBoolean("0"))
-        Assert.Equal(0.0F, WSConvert.ToBoolean("true"))
+        Assert.Equal(Of Object)(True, WSConvert.ToBoolean("1"))
+        Assert.Equal(Of Object)(False, WSConvert.ToBoolean("0"))
+        Assert.Equal(Of Object)(False, WSConvert.ToBoolean("true"))
     End Sub
 End Class
